@@ -229,7 +229,7 @@ Partial Class Form1
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(43, 23)
         Me.Button3.TabIndex = 2
-        Me.Button3.Text = "48"
+        Me.Button3.Text = "40"
         Me.Button3.UseVisualStyleBackColor = False
         '
         'Button4
@@ -309,7 +309,7 @@ Partial Class Form1
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(43, 23)
         Me.Button11.TabIndex = 10
-        Me.Button11.Text = "56"
+        Me.Button11.Text = "48"
         Me.Button11.UseVisualStyleBackColor = False
         '
         'Button12
@@ -319,7 +319,7 @@ Partial Class Form1
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(43, 23)
         Me.Button12.TabIndex = 11
-        Me.Button12.Text = "64"
+        Me.Button12.Text = "56"
         Me.Button12.UseVisualStyleBackColor = False
         '
         'Button13
@@ -329,7 +329,7 @@ Partial Class Form1
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(43, 23)
         Me.Button13.TabIndex = 12
-        Me.Button13.Text = "72"
+        Me.Button13.Text = "64"
         Me.Button13.UseVisualStyleBackColor = False
         '
         'Button14
@@ -339,7 +339,7 @@ Partial Class Form1
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(43, 23)
         Me.Button14.TabIndex = 13
-        Me.Button14.Text = "79"
+        Me.Button14.Text = "72"
         Me.Button14.UseVisualStyleBackColor = False
         '
         'Button15
@@ -349,7 +349,7 @@ Partial Class Form1
         Me.Button15.Name = "Button15"
         Me.Button15.Size = New System.Drawing.Size(43, 23)
         Me.Button15.TabIndex = 14
-        Me.Button15.Text = "87"
+        Me.Button15.Text = "80"
         Me.Button15.UseVisualStyleBackColor = False
         '
         'Button16
@@ -359,7 +359,7 @@ Partial Class Form1
         Me.Button16.Name = "Button16"
         Me.Button16.Size = New System.Drawing.Size(43, 23)
         Me.Button16.TabIndex = 15
-        Me.Button16.Text = "95"
+        Me.Button16.Text = "88"
         Me.Button16.UseVisualStyleBackColor = False
         '
         'Button17
@@ -369,7 +369,7 @@ Partial Class Form1
         Me.Button17.Name = "Button17"
         Me.Button17.Size = New System.Drawing.Size(43, 23)
         Me.Button17.TabIndex = 16
-        Me.Button17.Text = "103"
+        Me.Button17.Text = "96"
         Me.Button17.UseVisualStyleBackColor = False
         '
         'Button18
@@ -929,7 +929,7 @@ Partial Class Form1
         Me.Button73.Name = "Button73"
         Me.Button73.Size = New System.Drawing.Size(43, 23)
         Me.Button73.TabIndex = 72
-        Me.Button73.Text = "60"
+        Me.Button73.Text = "50"
         Me.Button73.UseVisualStyleBackColor = False
         '
         'Button74
@@ -939,7 +939,7 @@ Partial Class Form1
         Me.Button74.Name = "Button74"
         Me.Button74.Size = New System.Drawing.Size(43, 23)
         Me.Button74.TabIndex = 73
-        Me.Button74.Text = "77"
+        Me.Button74.Text = "66"
         Me.Button74.UseVisualStyleBackColor = False
         '
         'Button75
@@ -949,7 +949,7 @@ Partial Class Form1
         Me.Button75.Name = "Button75"
         Me.Button75.Size = New System.Drawing.Size(43, 23)
         Me.Button75.TabIndex = 74
-        Me.Button75.Text = "88"
+        Me.Button75.Text = "77"
         Me.Button75.UseVisualStyleBackColor = False
         '
         'Button76
@@ -959,7 +959,7 @@ Partial Class Form1
         Me.Button76.Name = "Button76"
         Me.Button76.Size = New System.Drawing.Size(43, 23)
         Me.Button76.TabIndex = 75
-        Me.Button76.Text = "99"
+        Me.Button76.Text = "88"
         Me.Button76.UseVisualStyleBackColor = False
         '
         'Button77
@@ -969,7 +969,7 @@ Partial Class Form1
         Me.Button77.Name = "Button77"
         Me.Button77.Size = New System.Drawing.Size(43, 23)
         Me.Button77.TabIndex = 76
-        Me.Button77.Text = "110"
+        Me.Button77.Text = "99"
         Me.Button77.UseVisualStyleBackColor = False
         '
         'Button78
@@ -979,7 +979,7 @@ Partial Class Form1
         Me.Button78.Name = "Button78"
         Me.Button78.Size = New System.Drawing.Size(43, 23)
         Me.Button78.TabIndex = 77
-        Me.Button78.Text = "121"
+        Me.Button78.Text = "110"
         Me.Button78.UseVisualStyleBackColor = False
         '
         'Button79
@@ -989,7 +989,7 @@ Partial Class Form1
         Me.Button79.Name = "Button79"
         Me.Button79.Size = New System.Drawing.Size(43, 23)
         Me.Button79.TabIndex = 78
-        Me.Button79.Text = "132"
+        Me.Button79.Text = "121"
         Me.Button79.UseVisualStyleBackColor = False
         '
         'Button80
@@ -999,7 +999,7 @@ Partial Class Form1
         Me.Button80.Name = "Button80"
         Me.Button80.Size = New System.Drawing.Size(43, 23)
         Me.Button80.TabIndex = 79
-        Me.Button80.Text = "143"
+        Me.Button80.Text = "132"
         Me.Button80.UseVisualStyleBackColor = False
         '
         'Button81
@@ -1009,7 +1009,7 @@ Partial Class Form1
         Me.Button81.Name = "Button81"
         Me.Button81.Size = New System.Drawing.Size(43, 23)
         Me.Button81.TabIndex = 80
-        Me.Button81.Text = "70"
+        Me.Button81.Text = "60"
         Me.Button81.UseVisualStyleBackColor = False
         '
         'Button82
@@ -1019,7 +1019,7 @@ Partial Class Form1
         Me.Button82.Name = "Button82"
         Me.Button82.Size = New System.Drawing.Size(43, 23)
         Me.Button82.TabIndex = 81
-        Me.Button82.Text = "80"
+        Me.Button82.Text = "70"
         Me.Button82.UseVisualStyleBackColor = False
         '
         'Button83
@@ -1029,7 +1029,7 @@ Partial Class Form1
         Me.Button83.Name = "Button83"
         Me.Button83.Size = New System.Drawing.Size(43, 23)
         Me.Button83.TabIndex = 82
-        Me.Button83.Text = "90"
+        Me.Button83.Text = "80"
         Me.Button83.UseVisualStyleBackColor = False
         '
         'Button84
@@ -1039,7 +1039,7 @@ Partial Class Form1
         Me.Button84.Name = "Button84"
         Me.Button84.Size = New System.Drawing.Size(43, 23)
         Me.Button84.TabIndex = 83
-        Me.Button84.Text = "100"
+        Me.Button84.Text = "90"
         Me.Button84.UseVisualStyleBackColor = False
         '
         'Button85
@@ -1049,7 +1049,7 @@ Partial Class Form1
         Me.Button85.Name = "Button85"
         Me.Button85.Size = New System.Drawing.Size(43, 23)
         Me.Button85.TabIndex = 84
-        Me.Button85.Text = "110"
+        Me.Button85.Text = "100"
         Me.Button85.UseVisualStyleBackColor = False
         '
         'Button86
@@ -1059,7 +1059,7 @@ Partial Class Form1
         Me.Button86.Name = "Button86"
         Me.Button86.Size = New System.Drawing.Size(43, 23)
         Me.Button86.TabIndex = 85
-        Me.Button86.Text = "120"
+        Me.Button86.Text = "110"
         Me.Button86.UseVisualStyleBackColor = False
         '
         'Button87
@@ -1069,7 +1069,7 @@ Partial Class Form1
         Me.Button87.Name = "Button87"
         Me.Button87.Size = New System.Drawing.Size(43, 23)
         Me.Button87.TabIndex = 86
-        Me.Button87.Text = "130"
+        Me.Button87.Text = "120"
         Me.Button87.UseVisualStyleBackColor = False
         '
         'Button88
@@ -1129,7 +1129,7 @@ Partial Class Form1
         Me.Button93.Name = "Button93"
         Me.Button93.Size = New System.Drawing.Size(43, 23)
         Me.Button93.TabIndex = 92
-        Me.Button93.Text = "66"
+        Me.Button93.Text = "55"
         Me.Button93.UseVisualStyleBackColor = False
         '
         'Button94
@@ -1179,7 +1179,7 @@ Partial Class Form1
         Me.Button98.Name = "Button98"
         Me.Button98.Size = New System.Drawing.Size(43, 23)
         Me.Button98.TabIndex = 97
-        Me.Button98.Text = "40"
+        Me.Button98.Text = "32"
         Me.Button98.UseVisualStyleBackColor = False
         '
         'Button99
@@ -1259,7 +1259,7 @@ Partial Class Form1
         Me.Button106.Name = "Button106"
         Me.Button106.Size = New System.Drawing.Size(43, 23)
         Me.Button106.TabIndex = 105
-        Me.Button106.Text = "50"
+        Me.Button106.Text = "40"
         Me.Button106.UseVisualStyleBackColor = False
         '
         'Button107
@@ -1279,7 +1279,7 @@ Partial Class Form1
         Me.Button108.Name = "Button108"
         Me.Button108.Size = New System.Drawing.Size(43, 23)
         Me.Button108.TabIndex = 107
-        Me.Button108.Text = "55"
+        Me.Button108.Text = "44"
         Me.Button108.UseVisualStyleBackColor = False
         '
         'Button109
@@ -1359,7 +1359,7 @@ Partial Class Form1
         Me.Button116.Name = "Button116"
         Me.Button116.Size = New System.Drawing.Size(43, 23)
         Me.Button116.TabIndex = 115
-        Me.Button116.Text = "32"
+        Me.Button116.Text = "24"
         Me.Button116.UseVisualStyleBackColor = False
         '
         'Button117
@@ -1369,7 +1369,7 @@ Partial Class Form1
         Me.Button117.Name = "Button117"
         Me.Button117.Size = New System.Drawing.Size(43, 23)
         Me.Button117.TabIndex = 116
-        Me.Button117.Text = "44"
+        Me.Button117.Text = "33"
         Me.Button117.UseVisualStyleBackColor = False
         '
         'Button118
@@ -1379,7 +1379,7 @@ Partial Class Form1
         Me.Button118.Name = "Button118"
         Me.Button118.Size = New System.Drawing.Size(43, 23)
         Me.Button118.TabIndex = 117
-        Me.Button118.Text = "40"
+        Me.Button118.Text = "30"
         Me.Button118.UseVisualStyleBackColor = False
         '
         'Button119
@@ -1409,7 +1409,7 @@ Partial Class Form1
         Me.Button121.Name = "Button121"
         Me.Button121.Size = New System.Drawing.Size(43, 23)
         Me.Button121.TabIndex = 120
-        Me.Button121.Text = "33"
+        Me.Button121.Text = "22"
         Me.Button121.UseVisualStyleBackColor = False
         '
         'Button122
@@ -1419,7 +1419,7 @@ Partial Class Form1
         Me.Button122.Name = "Button122"
         Me.Button122.Size = New System.Drawing.Size(43, 23)
         Me.Button122.TabIndex = 121
-        Me.Button122.Text = "30"
+        Me.Button122.Text = "20"
         Me.Button122.UseVisualStyleBackColor = False
         '
         'Button123
@@ -1620,7 +1620,7 @@ Partial Class Form1
         Me.Button142.Name = "Button142"
         Me.Button142.Size = New System.Drawing.Size(43, 23)
         Me.Button142.TabIndex = 141
-        Me.Button142.Text = "20"
+        Me.Button142.Text = "10"
         Me.Button142.UseVisualStyleBackColor = False
         '
         'Button143
@@ -1630,7 +1630,7 @@ Partial Class Form1
         Me.Button143.Name = "Button143"
         Me.Button143.Size = New System.Drawing.Size(43, 23)
         Me.Button143.TabIndex = 142
-        Me.Button143.Text = "22"
+        Me.Button143.Text = "11"
         Me.Button143.UseVisualStyleBackColor = False
         '
         'Button144
