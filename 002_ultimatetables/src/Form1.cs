@@ -5,7 +5,7 @@ namespace ultimatetables {
     using Microsoft.VisualBasic.CompilerServices;
     using System.Windows.Forms;
     
-    public partial class Form1 : Form {
+    public partial class Form1 : timestables2.Form1 {
         private void Button149_Click(object sender, EventArgs e) {
             object speaker;
             speaker = RuntimeHelpers.GetObjectValue(Interaction.CreateObject("Sapi.Spvoice", ""));
