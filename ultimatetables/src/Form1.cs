@@ -12,22 +12,19 @@ namespace ultimatetables {
             string text = "Well done you are a smart cookie";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
-            string text4 = "Well done you are " + "a smart cookie";
-            Interaction.MsgBox(text4, MsgBoxStyle.OkOnly, null);
+            string message = "Well done you are " + "a smart cookie";
+            Interaction.MsgBox(message, MsgBoxStyle.OkOnly, null);
         }
         private void Button184_Click(object sender, EventArgs e) {
-            int i = 10;
             int j;
-            for (j = 1; j <= i; j += 1) {
+            for (j = 1; j <= 10; j += 1) {
                 Interaction.MsgBox(j, MsgBoxStyle.OkOnly, null);
             }
             object speaker;
@@ -35,14 +32,12 @@ namespace ultimatetables {
             string text = "1, 2, 3, 4, 5, 6, 7, 8, 9, 10, " + "Did you think that was Easy, " + " I did";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button181_Click(object sender, EventArgs e) {
@@ -51,17 +46,15 @@ namespace ultimatetables {
             string text = "You are wrong this time have another go";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
-            string text4 = "you are wrong this time " + " have another go";
-            Interaction.MsgBox(text4, MsgBoxStyle.OkOnly, null);
+            string message = "you are wrong this time " + " have another go";
+            Interaction.MsgBox(message, MsgBoxStyle.OkOnly, null);
         }
         private void Button182_Click(object sender, EventArgs e) {
             object speaker;
@@ -69,17 +62,15 @@ namespace ultimatetables {
             string text = "Well done, you are super clever";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
-            string text4 = "Well done you are " + "super clever";
-            Interaction.MsgBox(text4, MsgBoxStyle.OkOnly, null);
+            string message = "Well done you are " + "super clever";
+            Interaction.MsgBox(message, MsgBoxStyle.OkOnly, null);
         }
         private void Button183_Click(object sender, EventArgs e) {
             object speaker;
@@ -87,17 +78,15 @@ namespace ultimatetables {
             string text = "No no, you are wrong please have another go";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
-            string text4 = "No no, you are wrong please" + " have another go";
-            Interaction.MsgBox(text4, MsgBoxStyle.OkOnly, null);
+            string message = "No no, you are wrong please" + " have another go";
+            Interaction.MsgBox(message, MsgBoxStyle.OkOnly, null);
         }
         private void Button192_Click(object sender, EventArgs e) {
             My.MyProject.Forms.Form9.ShowDialog();
@@ -106,14 +95,12 @@ namespace ultimatetables {
             string text = "Good bye";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Label5_Click(object sender, EventArgs e) {
@@ -133,14 +120,12 @@ namespace ultimatetables {
             string text = "Please come back";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button185_Click(object sender, EventArgs e) {
@@ -150,14 +135,12 @@ namespace ultimatetables {
             string text = "quiz corner dot example has more quizzes for you";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button190_Click(object sender, EventArgs e) {
@@ -175,14 +158,12 @@ namespace ultimatetables {
             string text = "I hope you had a nice time";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button160_Click(object sender, EventArgs e) {
@@ -191,14 +172,12 @@ namespace ultimatetables {
             string text = "two";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button152_Click(object sender, EventArgs e) {
@@ -207,14 +186,12 @@ namespace ultimatetables {
             string text = "ten";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void TextBox1_TextChanged(object sender, EventArgs e) {
@@ -225,14 +202,12 @@ namespace ultimatetables {
             string text = "nine";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button154_Click(object sender, EventArgs e) {
@@ -241,14 +216,12 @@ namespace ultimatetables {
             string text = "eight";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button155_Click(object sender, EventArgs e) {
@@ -257,14 +230,12 @@ namespace ultimatetables {
             string text = "seven";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button156_Click(object sender, EventArgs e) {
@@ -273,14 +244,12 @@ namespace ultimatetables {
             string text = "six";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button157_Click(object sender, EventArgs e) {
@@ -289,14 +258,12 @@ namespace ultimatetables {
             string text = "five";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button158_Click(object sender, EventArgs e) {
@@ -305,14 +272,12 @@ namespace ultimatetables {
             string text = "four";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button159_Click(object sender, EventArgs e) {
@@ -321,14 +286,12 @@ namespace ultimatetables {
             string text = "three";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button161_Click(object sender, EventArgs e) {
@@ -337,14 +300,12 @@ namespace ultimatetables {
             string text = "one";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button151_Click(object sender, EventArgs e) {
@@ -353,14 +314,12 @@ namespace ultimatetables {
             string text = "eleven";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button174_Click(object sender, EventArgs e) {
@@ -369,14 +328,12 @@ namespace ultimatetables {
             string text = "twelve";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button150_Click(object sender, EventArgs e) {
@@ -385,14 +342,12 @@ namespace ultimatetables {
             string text = "one";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button133_Click(object sender, EventArgs e) {
@@ -401,14 +356,12 @@ namespace ultimatetables {
             string text = "1 times 1 = 1";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button132_Click(object sender, EventArgs e) {
@@ -417,14 +370,12 @@ namespace ultimatetables {
             string text = "1 times 2 = 2";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button112_Click(object sender, EventArgs e) {
@@ -433,14 +384,12 @@ namespace ultimatetables {
             string text = "1 times 3 = 3";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button104_Click(object sender, EventArgs e) {
@@ -449,14 +398,12 @@ namespace ultimatetables {
             string text = "1 times 4 = 4";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button1_Click(object sender, EventArgs e) {
@@ -465,14 +412,12 @@ namespace ultimatetables {
             string text = "1 times 5 = 5";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button66_Click(object sender, EventArgs e) {
@@ -481,14 +426,12 @@ namespace ultimatetables {
             string text = "1 times 6 = 6";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button65_Click(object sender, EventArgs e) {
@@ -497,14 +440,12 @@ namespace ultimatetables {
             string text = "1 times 7 = 7";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button64_Click(object sender, EventArgs e) {
@@ -513,14 +454,12 @@ namespace ultimatetables {
             string text = "1 times 8 = 8";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button63_Click(object sender, EventArgs e) {
@@ -529,14 +468,12 @@ namespace ultimatetables {
             string text = "1 times 9 = 9";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button62_Click(object sender, EventArgs e) {
@@ -545,14 +482,12 @@ namespace ultimatetables {
             string text = "1 times 10 = 10";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button61_Click(object sender, EventArgs e) {
@@ -561,14 +496,12 @@ namespace ultimatetables {
             string text = "1 times 11 = 11";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
         private void Button60_Click(object sender, EventArgs e) {
@@ -577,14 +510,12 @@ namespace ultimatetables {
             string text = "1 times 12 = 12";
             object[] array = new object[] {
                     text};
-            object[] array2;
-            array2 = array;
             bool[] array3;
             array3 = new bool[] {
                     true};
-            NewLateBinding.LateCall(RuntimeHelpers.GetObjectValue(speaker), null, "Speak", array2, null, null, array3, true);
+            NewLateBinding.LateCall(speaker, null, "Speak", array, null, null, array3, true);
             if (array3[0]) {
-                text = ((string)(Conversions.ChangeType(RuntimeHelpers.GetObjectValue(RuntimeHelpers.GetObjectValue(array[0])), typeof(string))));
+                text = ((string)(Conversions.ChangeType(array[0], typeof(string))));
             }
         }
     }
